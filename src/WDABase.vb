@@ -919,7 +919,7 @@ Public Class WDABase
                         sTempText = sTempText & sTempString & " = """ & sDetails(166) & ""","
                     Case "[Yr14opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(190) & ""","
+                        sTempText = sTempText & sTempString & " = """ & sDetails(185) & ""","
                     Case "[Mailto]"
                         'Text field
                         sTempText = sTempText & sTempString & " = """ & sDetails(25) & ""","

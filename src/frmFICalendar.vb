@@ -1,0 +1,3 @@
+Public Class frmFICalendar
+    Inherits System.Windows.Forms.Form
+End Class

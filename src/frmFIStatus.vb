@@ -1,0 +1,3 @@
+Public Class frmFIStatus
+    Inherits System.Windows.Forms.Form
+End Class

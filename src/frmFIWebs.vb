@@ -1,0 +1,3 @@
+Public Class frmFIWebs
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,30 @@
+Imports App = PriraLio.My.MyProject
+
+Public Class StartTests
+
+    ' The splash reads {fipath}.cfg beside the program, which here names the test's database folder.
+    Public Shared Function WriteCfg(ByVal sLine As String) As String
+        Dim sCfg As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "{fipath}.cfg")
+        File.WriteAllText(sCfg, sLine & vbCrLf)
+        Return sCfg
+    End Function
+
+    <Fact>
+    Public Sub Splash_load_finds_the_database_and_makes_fi_mdb()
+        Using db As New TestDatabase(withFi:=False), boxes As New MessageBoxes
+            Dim sCfg As String = WriteCfg(db.Folder)
+            Try
+                sDbasepath = "" : dbname = ""
+                App.Forms.frmFISSplash.Show()
+
+                Assert.Equal(db.Folder, sDbasepath)
+                Assert.Equal(db.Folder & "\fi.mdb", dbname)
+                Assert.True(File.Exists(Path.Combine(db.Folder, "fi.mdb")))
+                Assert.StartsWith("Your registration file is not found.", boxes.Texts.Single())
+                Assert.StartsWith("Version ", App.Forms.frmFISSplash.lblVersion.Text)
+            Finally
+                File.Delete(sCfg)
+            End Try
+        End Using
+    End Sub
+End Class
