@@ -170,6 +170,24 @@ CREATE TABLE [Audit] (
   [Action] TEXT
 );
 
+-- Staff: item 0 is the ID sent as Teacher, item 4 the name shown to students.
+CREATE TABLE [Users] (
+  [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [User_name] TEXT,
+  [Password] TEXT,
+  [Rights] TEXT,
+  [Staff_name] TEXT
+);
+
+CREATE TABLE [Messages] (
+  [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [Date] TEXT,
+  [Student] TEXT,
+  [Year] TEXT,
+  [Teacher] TEXT,
+  [Message] TEXT
+);
+
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 1', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 2', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Pin digits', '4');
@@ -179,3 +197,8 @@ INSERT INTO [Students] ([Family name], [First names], [Preferred name], [SMS Num
   VALUES ('Tamihana', 'Aroha Mere', 'Aroha', '10001', '10TA', '10', 'F', 'aroha@example.org', '09 555 0101', '12 Kowhai Street', 'Tamihana', 'BJRZ', 'Music' || char(13) || char(10) || 'Rugby', 'Nursing');
 INSERT INTO [Students] ([Family name], [First names], [Preferred name], [SMS Number], [Class], [Yearlevel], [Gender], [Email], [Home phone], [Address1], [Logon], [Password])
   VALUES ('O''Connor', 'James', 'Jim', '10002', '11OC', '11', 'M', 'jim@example.org', '09 555 0102', '3 Rimu Road', 'OConnor', 'FNV3');
+
+-- The administrator has no name to show, so students don't see it.
+INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('mwilson', '', '', 'Mrs Wilson');
+INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('admin', '', '', '');
+INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('jpatel', '', '', 'Mr Patel');

@@ -21,7 +21,7 @@ Public Class Grid
     Private ReadOnly mCells As New List(Of List(Of String))
     Private ReadOnly mWidths As New List(Of Integer)
     Private mExtendLastCol As Boolean
-    Private mSelectedRow As Integer = 1
+    Private mSelectedRow As Integer = -1
 
     Public Property DisplayFocusRect As Boolean = True
     Public Property SelectionMode As SelectionModeEnum = SelectionModeEnum.Free

@@ -62,7 +62,7 @@ Public Class LogonTests
             Assert.True(MainIsOpen())
 
             App.Forms.frmFISMain.Dispose()
-            splash.PictureBox3.GetType.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(splash.PictureBox3, {EventArgs.Empty})
+            RaiseClick(splash.PictureBox3)
             Assert.True(MainIsOpen())
         End Using
     End Sub

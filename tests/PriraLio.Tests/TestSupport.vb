@@ -84,3 +84,23 @@ Public Class MessageBoxes
         mTimer.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' What a user's click does to a control.
+''' </summary>
+Public Module UserClicks
+
+    Public Sub RaiseClick(ByVal control As Control)
+        Raise(control, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ' The mouse goes down on the row, then Click is raised.
+    Public Sub ClickRow(ByVal grid As FlexCell.Grid, ByVal iRow As Integer)
+        Raise(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, CInt((iRow + 0.5) * (grid.Font.Height + 4)), 0))
+        RaiseClick(grid)
+    End Sub
+
+    Private Sub Raise(ByVal control As Control, ByVal sMethod As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(sMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+End Module
