@@ -194,9 +194,9 @@ INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Pin digits', '4');
 
 -- Passwords as encode_password stores them: BJRZ is 1234, FNV3 is 5678.
 INSERT INTO [Students] ([Family name], [First names], [Preferred name], [SMS Number], [Class], [Yearlevel], [Gender], [Email], [Home phone], [Address1], [Logon], [Password], [Interests10], [Ideas10])
-  VALUES ('Tamihana', 'Aroha Mere', 'Aroha', '10001', '10TA', '10', 'F', 'aroha@example.org', '09 555 0101', '12 Kowhai Street', 'Tamihana', 'BJRZ', 'Music' || char(13) || char(10) || 'Rugby', 'Nursing');
+  VALUES ('Tamihana', 'Aroha Mere', 'Aroha', '10001', '10TA', '10', 'Female', 'aroha@example.org', '09 555 0101', '12 Kowhai Street', 'Tamihana', 'BJRZ', 'Music' || char(13) || char(10) || 'Rugby', 'Nursing');
 INSERT INTO [Students] ([Family name], [First names], [Preferred name], [SMS Number], [Class], [Yearlevel], [Gender], [Email], [Home phone], [Address1], [Logon], [Password])
-  VALUES ('O''Connor', 'James', 'Jim', '10002', '11OC', '11', 'M', 'jim@example.org', '09 555 0102', '3 Rimu Road', 'OConnor', 'FNV3');
+  VALUES ('O''Connor', 'James', 'Jim', '10002', '11OC', '11', 'Male', 'jim@example.org', '09 555 0102', '3 Rimu Road', 'OConnor', 'FNV3');
 
 -- The administrator has no name to show, so students don't see it.
 INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('mwilson', '', '', 'Mrs Wilson');
