@@ -188,6 +188,12 @@ CREATE TABLE [Messages] (
   [Message] TEXT
 );
 
+CREATE TABLE [Websites] (
+  [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [Site_name] TEXT,
+  [Address] TEXT
+);
+
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 1', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 2', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Pin digits', '4');
@@ -202,3 +208,7 @@ INSERT INTO [Students] ([Family name], [First names], [Preferred name], [SMS Num
 INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('mwilson', '', '', 'Mrs Wilson');
 INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('admin', '', '', '');
 INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('jpatel', '', '', 'Mr Patel');
+
+INSERT INTO [Websites] ([Site_name], [Address]) VALUES ('StudyLink', 'https://www.studylink.govt.nz');
+INSERT INTO [Websites] ([Site_name], [Address]) VALUES ('Careers New Zealand', 'https://www.careers.govt.nz');
+INSERT INTO [Websites] ([Site_name], [Address]) VALUES ('NZQA', 'https://www.nzqa.govt.nz');
