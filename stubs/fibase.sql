@@ -194,6 +194,13 @@ CREATE TABLE [Websites] (
   [Address] TEXT
 );
 
+-- Dates as the Jet stand-in binds a date: yyyy-MM-dd HH:mm:ss.
+CREATE TABLE [Calendar] (
+  [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [Date] DATETIME,
+  [Event] TEXT
+);
+
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 1', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 2', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Pin digits', '4');
@@ -212,3 +219,6 @@ INSERT INTO [Users] ([User_name], [Password], [Rights], [Staff_name]) VALUES ('j
 INSERT INTO [Websites] ([Site_name], [Address]) VALUES ('StudyLink', 'https://www.studylink.govt.nz');
 INSERT INTO [Websites] ([Site_name], [Address]) VALUES ('Careers New Zealand', 'https://www.careers.govt.nz');
 INSERT INTO [Websites] ([Site_name], [Address]) VALUES ('NZQA', 'https://www.nzqa.govt.nz');
+
+INSERT INTO [Calendar] ([Date], [Event]) VALUES ('2027-05-12 00:00:00', 'Careers expo in the school hall');
+INSERT INTO [Calendar] ([Date], [Event]) VALUES ('2027-03-03 00:00:00', 'University liaison visit');
