@@ -27,4 +27,33 @@ Public Class StartTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Without_fipath_cfg_the_dialog_writes_the_folder_that_the_splash_then_reads()
+        Using db As New TestDatabase(withFi:=False), boxes As New MessageBoxes
+            Dim sCfg As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "{fipath}.cfg")
+            Dim bStayed As Boolean
+            File.Delete(sCfg)
+            Try
+                Using New WhenShown(Of frmFIStatus)(Sub(dlg)
+                                                        dlg.optFolder.Checked = True
+                                                        dlg.txtFolder.Text = Path.Combine(db.Folder, "nowhere")
+                                                        dlg.cmdOK.PerformClick()
+                                                        bStayed = dlg.Visible
+                                                        dlg.txtFolder.Text = db.Folder
+                                                        dlg.cmdOK.PerformClick()
+                                                    End Sub)
+                    App.Forms.frmFISSplash.Show()
+                End Using
+
+                Assert.True(bStayed)
+                Assert.StartsWith("The database (fi.mdb or fibase.mdb) cannot be found", boxes.Texts(0))
+                Assert.Equal({db.Folder}, File.ReadAllLines(sCfg))
+                Assert.Equal(db.Folder, sDbasepath)
+                Assert.True(File.Exists(Path.Combine(db.Folder, "fi.mdb")))
+            Finally
+                File.Delete(sCfg)
+            End Try
+        End Using
+    End Sub
 End Class

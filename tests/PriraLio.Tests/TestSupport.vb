@@ -86,6 +86,39 @@ Public Class MessageBoxes
 End Class
 
 ''' <summary>
+''' Does what a user does in a modal form of type T once it shows, while the code that showed it waits.
+''' </summary>
+Public Class WhenShown(Of T As Form)
+    Implements IDisposable
+
+    Private WithEvents mTimer As New Timer With {.Interval = 50}
+    Private ReadOnly mAction As Action(Of T)
+    Private mError As Exception
+
+    Public Sub New(ByVal action As Action(Of T))
+        mAction = action
+        mTimer.Start()
+    End Sub
+
+    Private Sub mTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
+        Dim frm As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+        If frm Is Nothing Then Exit Sub
+        mTimer.Stop()
+        Try
+            mAction(frm)
+        Catch ex As Exception
+            mError = ex
+            frm.Close()
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        mTimer.Dispose()
+        If mError IsNot Nothing Then Throw New Exception("The action in " & GetType(T).Name & " failed", mError)
+    End Sub
+End Class
+
+''' <summary>
 ''' What a user's click does to a control.
 ''' </summary>
 Public Module UserClicks
