@@ -201,6 +201,25 @@ CREATE TABLE [Calendar] (
   [Event] TEXT
 );
 
+-- The completion flags take Jet's True and False.
+CREATE TABLE [Appointments] (
+  [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [Student] TEXT,
+  [Student_ID] INTEGER,
+  [Appointment_date] TEXT,
+  [Appointment_time] TEXT,
+  [Date_made] TEXT,
+  [Purpose] TEXT,
+  [Notified] TEXT,
+  [Before] TEXT,
+  [Before_complete] BIT,
+  [Details] TEXT,
+  [After] TEXT,
+  [After_date] TEXT,
+  [After_complete] BIT,
+  [User] TEXT
+);
+
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 1', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Student access 2', '1');
 INSERT INTO [Defaults] ([Setting], [Value]) VALUES ('Pin digits', '4');

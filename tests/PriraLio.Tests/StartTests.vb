@@ -45,6 +45,7 @@ Public Class StartTests
                                                     End Sub)
                     App.Forms.frmFISSplash.Show()
                 End Using
+                App.Forms.frmFIStatus.Dispose()
 
                 Assert.True(bStayed)
                 Assert.StartsWith("The database (fi.mdb or fibase.mdb) cannot be found", boxes.Texts(0))
