@@ -57,4 +57,21 @@ Public Class StartTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_newer_program_on_the_file_server_is_reported_when_FISUpdate_is_missing()
+        Using db As New TestDatabase, boxes As New MessageBoxes
+            Dim sNewer As String = Path.Combine(db.Folder, "PriraLio.exe")
+            File.Copy(GetType(frmFISSplash).Assembly.Location, sNewer)
+            File.SetLastWriteTime(sNewer, Now.AddDays(2))
+            Dim sCfg As String = WriteCfg(db.Folder)
+            Try
+                App.Forms.frmFISSplash.Show()
+            Finally
+                File.Delete(sCfg)
+            End Try
+
+            Assert.StartsWith("A more recent version of PriraLio is available on the file server" & vbCr & "The program to automatically copy it", boxes.Texts(0))
+        End Using
+    End Sub
 End Class
