@@ -2,6 +2,7 @@
 -- the tables that PriraLio reads and writes, in SQLite, with a few sample rows to start with.
 -- Make it with: sqlite3 fibase.mdb < fibase.sql
 
+-- The settings that get_default reads; a setting that is absent reads as empty.
 CREATE TABLE [Defaults] (
   [Setting] TEXT PRIMARY KEY,
   [Value] TEXT
