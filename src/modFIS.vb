@@ -71,6 +71,44 @@ Module modFIS
     End Function
 
     ''' <summary>
+    ''' Lists the two columns of the query that WDA holds in grd, a row each under two headings
+    ''' (column 0 is hidden); a date shows as dd/MM/yyyy. WDA is disposed.
+    ''' </summary>
+    Public Sub list_in_grid(ByVal grd As FlexCell.Grid, ByVal WDA As WDABase, ByVal sHeading1 As String, ByVal iWidth1 As Integer, ByVal sHeading2 As String)
+        Dim i As Integer
+        Dim j As Integer
+
+        With grd
+            .Cols = 3
+            .Rows = 1
+            .Column(0).Width = 0
+            .Column(1).Width = iWidth1
+            .Cell(0, 1).Text = sHeading1
+            .Cell(0, 2).Text = sHeading2
+            .ExtendLastCol = True
+            .DisplayFocusRect = False
+        End With
+
+        WDA.InitialiseDataAdapter()
+        Dim dt As New DataTable
+        WDA.FillDataTable(dt)
+
+        grd.Rows = dt.Rows.Count + 1
+        For i = 0 To dt.Rows.Count - 1
+            For j = 0 To 1
+                If TypeOf dt.Rows(i).Item(j) Is Date Then
+                    grd.Cell(i + 1, j + 1).Text = Format(dt.Rows(i).Item(j), "dd/MM/yyyy")
+                Else
+                    grd.Cell(i + 1, j + 1).Text = "" & dt.Rows(i).Item(j)
+                End If
+            Next j
+        Next i
+
+        dt.Dispose()
+        WDA.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' The main window's panel colour from the setting "Background colour" (a colour number);
     ''' the default stays where none is stored.
     ''' </summary>

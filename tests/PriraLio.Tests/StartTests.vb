@@ -3,10 +3,11 @@ Imports App = PriraLio.My.MyProject
 Public Class StartTests
 
     ' The splash reads {fipath}.cfg beside the program, which here names the test's database folder.
+    Private Shared ReadOnly sCfgPath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "{fipath}.cfg")
+
     Public Shared Function WriteCfg(ByVal sLine As String) As String
-        Dim sCfg As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "{fipath}.cfg")
-        File.WriteAllText(sCfg, sLine & vbCrLf)
-        Return sCfg
+        File.WriteAllText(sCfgPath, sLine & vbCrLf)
+        Return sCfgPath
     End Function
 
     <Fact>
@@ -31,7 +32,7 @@ Public Class StartTests
     <Fact>
     Public Sub Without_fipath_cfg_the_dialog_writes_the_folder_that_the_splash_then_reads()
         Using db As New TestDatabase(withFi:=False), boxes As New MessageBoxes
-            Dim sCfg As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "{fipath}.cfg")
+            Dim sCfg As String = sCfgPath
             Dim bStayed As Boolean
             File.Delete(sCfg)
             Try
