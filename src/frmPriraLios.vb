@@ -86,6 +86,21 @@ Public Class frmPriraLios
         End If
     End Sub
 
+    ' Panel4 lies over TabControl1's tabs: each button of Panel3 shows its page.
+    Private Sub cmdPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYear7.Click, cmdYear8.Click, _
+            cmdYear9.Click, cmdYear10.Click, cmdYear11.Click, cmdYear12.Click, cmdYear13.Click, cmdYear14.Click, cmdAllyears.Click, _
+            cmdSubjects.Click, cmdWork.Click, cmdPhotos.Click, cmdStandards.Click, cmdEvents.Click, cmdAppointments.Click, _
+            cmdNotes.Click, cmdSensitive.Click, cmdCaregivers.Click, cmdDestination.Click
+        Dim oPages() As Object = { _
+            cmdYear7, TabPage1, cmdYear8, TabPage2, cmdYear9, TabPage29, cmdYear10, TabPage4, cmdYear11, TabPage5, _
+            cmdYear12, TabPage6, cmdYear13, TabPage7, cmdYear14, TabPage35, cmdAllyears, TabPage8, cmdSubjects, TabPage11, _
+            cmdWork, TabPage16, cmdPhotos, TabPage38, cmdStandards, TabPage14, cmdEvents, TabPage15, _
+            cmdAppointments, TabPage9, cmdNotes, TabPage12, cmdSensitive, TabPage10, cmdCaregivers, TabPage13, _
+            cmdDestination, TabPage23}
+
+        TabControl1.SelectedTab = oPages(Array.IndexOf(oPages, sender) + 1)
+    End Sub
+
     ' Another main-window button or the close box closes the form: what was typed is saved.
     Private Sub frmPriraLios_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim n As Integer

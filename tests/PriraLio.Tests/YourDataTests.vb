@@ -20,6 +20,8 @@ Public Class YourDataTests
             Assert.Equal("09 555 0101", frm.txtHomephone.Text)
             Assert.Equal({"Music", "Rugby"}, frm.lstInterests10.Items.Cast(Of String))
             Assert.Equal("Nursing", frm.txtIdeas10.Text)
+            frm.cmdYear10.PerformClick()
+            Assert.Same(frm.TabPage4, frm.TabControl1.SelectedTab)
 
             frm.txtFirstnames.Text = "Aroha Kim"
             frm.txtIdeas7.Text = "Vet's assistant"
