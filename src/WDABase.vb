@@ -220,8 +220,11 @@ Public Class WDABase
         InitialiseCommand()
         OpenConnection()
 
-        NoOfRecords = Command.ExecuteNonQuery()
-        CloseConnection()
+        Try
+            NoOfRecords = Command.ExecuteNonQuery()
+        Finally
+            CloseConnection()
+        End Try
 
     End Sub
     Public Function retrieve_student_data(ByVal lRec As Long, ByVal iField As Integer) As String
@@ -259,9 +262,11 @@ Public Class WDABase
 
         OpenConnection()
 
-        NoOfRecords = Command.ExecuteNonQuery()
-
-        CloseConnection()
+        Try
+            NoOfRecords = Command.ExecuteNonQuery()
+        Finally
+            CloseConnection()
+        End Try
 
     End Sub
     Public Sub save_student(ByRef lRecid As Long, ByVal sFieldsin As String)
@@ -529,6 +534,8 @@ Public Class WDABase
             'Change data
 
             Dim sTempText As String = ""
+            Dim oValues As New List(Of String)
+            Dim sValue As String
             Dim pos As Integer
             Dim sTempString As String
             Dim spin As String
@@ -600,452 +607,452 @@ Public Class WDABase
 
                     Case "[Family name]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(2) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(2))
                     Case "[First names]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(5) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(5))
                     Case "[Preferred name]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(4) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(4))
                     Case "[SMS Number]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(1) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(1))
 
                     Case "[NSID]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(14) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(14))
                     Case "[Yearlevel]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(9) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(9))
                     Case "[Class]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(6) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(6))
                     Case "[Group]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(201) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(201))
 
                     Case "[Gender]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(10) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(10))
                     Case "[Date of Birth]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(13) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(13))
                     Case "[Ethnicity]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(11) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(11))
                     Case "[Home phone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(15) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(15))
                     Case "[Cell phone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(16) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(16))
                     Case "[Email]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(17) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(17))
                     Case "[Address1]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(18) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(18))
                     Case "[Address2]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(19) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(19))
                     Case "[Address3]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(20) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(20))
                     Case "[Address4]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(21) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(21))
                     Case "[Postcode]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(22) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(22))
                     Case "[Logon]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(23) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(23))
                     Case "[Password]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(24) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(24))
                     Case "[General_Notes]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(51) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(51))
                     Case "[Interests7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(61) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(61))
                     Case "[Skills7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(62) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(62))
                     Case "[Favsubjects7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(63) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(63))
                     Case "[Bestsubjects7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(64) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(64))
                     Case "[Qualities7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(65) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(65))
                     Case "[Values7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(66) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(66))
                     Case "[Achievements7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(67) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(67))
                     Case "[Goals7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(68) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(68))
                     Case "[Ideas7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(69) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(69))
                     Case "[Interests8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(70) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(70))
                     Case "[Skills8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(71) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(71))
                     Case "[Favsubjects8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(72) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(72))
                     Case "[Bestsubjects8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(73) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(73))
                     Case "[Qualities8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(74) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(74))
                     Case "[Values8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(75) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(75))
                     Case "[Achievements8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(76) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(76))
                     Case "[Goals8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(77) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(77))
                     Case "[Ideas8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(78) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(78))
                     Case "[Interests9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(79) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(79))
                     Case "[Skills9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(80) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(80))
                     Case "[Favsubjects9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(81) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(81))
                     Case "[Bestsubjects9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(82) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(82))
                     Case "[Qualities9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(83) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(83))
                     Case "[Values9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(84) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(84))
                     Case "[Achievements9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(85) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(85))
                     Case "[Goals9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(86) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(86))
                     Case "[Ideas9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(87) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(87))
                     Case "[Interests10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(88) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(88))
                     Case "[Skills10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(89) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(89))
                     Case "[Favsubjects10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(90) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(90))
                     Case "[Bestsubjects10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(91) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(91))
                     Case "[Qualities10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(92) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(92))
                     Case "[Values10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(93) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(93))
                     Case "[Achievements10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(94) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(94))
                     Case "[Goals10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(95) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(95))
                     Case "[Ideas10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(96) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(96))
                     Case "[Interests11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(97) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(97))
                     Case "[Skills11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(98) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(98))
                     Case "[Favsubjects11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(99) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(99))
                     Case "[Bestsubjects11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(100) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(100))
                     Case "[Qualities11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(101) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(101))
                     Case "[Values11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(102) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(102))
                     Case "[Achievements11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(103) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(103))
                     Case "[Goals11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(104) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(104))
                     Case "[Ideas11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(105) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(105))
                     Case "[Interests12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(106) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(106))
                     Case "[Skills12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(107) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(107))
                     Case "[Favsubjects12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(108) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(108))
                     Case "[Bestsubjects12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(109) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(109))
                     Case "[Qualities12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(110) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(110))
                     Case "[Values12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(111) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(111))
                     Case "[Achievements12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(112) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(112))
                     Case "[Goals12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(113) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(113))
                     Case "[Ideas12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(114) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(114))
                     Case "[Interests13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(115) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(115))
                     Case "[Skills13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(116) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(116))
                     Case "[Favsubjects13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(117) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(117))
                     Case "[Bestsubjects13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(118) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(118))
                     Case "[Qualities13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(119) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(119))
                     Case "[Values13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(120) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(120))
                     Case "[Achievements13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(121) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(121))
                     Case "[Goals13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(122) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(122))
                     Case "[Ideas13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(123) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(123))
 
                     Case "[Interests14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(191) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(191))
                     Case "[Skills14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(192) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(192))
                     Case "[Favsubjects14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(193) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(193))
                     Case "[Bestsubjects14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(194) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(194))
                     Case "[Qualities14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(195) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(195))
                     Case "[Values14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(196) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(196))
                     Case "[Achievements14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(197) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(197))
                     Case "[Goals14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(198) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(198))
                     Case "[Ideas14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(199) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(199))
 
                     Case "[Events]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(52) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(52))
                     Case "[Star]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(53) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(53))
                     Case "[Gateway]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(54) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(54))
                     Case "[Others]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(55) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(55))
                     Case "[Sensitive]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(56) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(56))
                     Case "[Yr8opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(161) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(161))
                     Case "[Yr9opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(162) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(162))
                     Case "[Yr10opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(163) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(163))
                     Case "[Yr11opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(164) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(164))
                     Case "[Yr12opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(165) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(165))
                     Case "[Yr13opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(166) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(166))
                     Case "[Yr14opts]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(185) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(185))
                     Case "[Mailto]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(25) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(25))
                     Case "[CG1Name]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(167) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(167))
                     Case "[CG1Add1]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(168) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(168))
                     Case "[CG1Add2]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(169) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(169))
                     Case "[CG1Add3]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(170) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(170))
                     Case "[CG1Add4]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(171) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(171))
                     Case "[CG1Hphone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(26) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(26))
                     Case "[CG1Wphone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(27) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(27))
                     Case "[CG1Cphone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(28) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(28))
                     Case "[CG1Email]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(29) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(29))
                     Case "[CG2Name]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(172) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(172))
                     Case "[CG2Add1]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(173) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(173))
                     Case "[CG2Add2]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(174) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(174))
                     Case "[CG2Add3]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(175) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(175))
                     Case "[CG2Add4]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(176) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(176))
                     Case "[CG2Hphone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(30) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(30))
                     Case "[CG2Wphone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(31) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(31))
                     Case "[CG2Cphone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(32) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(32))
                     Case "[CG2Email]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(33) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(33))
                     Case "[CGComments]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(177) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(177))
                     Case "[Date left]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(178) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(178))
                     Case "[Destination]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(179) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(179))
                     Case "[Achievements]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(180) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(180))
                     Case "[Employments]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(181) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(181))
                     Case "[Contact details]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(182) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(182))
                     Case "[Dest7]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(41) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(41))
                     Case "[Dest8]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(42) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(42))
                     Case "[Dest9]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(43) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(43))
                     Case "[Dest10]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(44) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(44))
                     Case "[Dest11]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(45) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(45))
                     Case "[Dest12]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(46) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(46))
                     Case "[Dest13]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(47) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(47))
                     Case "[Dest14]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(200) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(200))
                     Case "[NZQA]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(49) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(49))
                     Case "[Medical]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(48) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(48))
                     Case "[Changed data]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(183) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(183))
                     Case "[Experiences]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(184) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(184))
                     Case "[NCEACalc]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(186) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(186))
                     Case "[CG1Relat]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(187) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(187))
                     Case "[CG2Relat]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & sDetails(188) & ""","
+                        add_field_value(sTempText, oValues, sTempString, sDetails(188))
                     Case "[Doctor]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & choppit(sDetails(189), 30) & ""","
+                        add_field_value(sTempText, oValues, sTempString, choppit(sDetails(189), 30))
                     Case "[Docphone]"
                         'Text field
-                        sTempText = sTempText & sTempString & " = """ & choppit(sDetails(190), 20) & ""","
+                        add_field_value(sTempText, oValues, sTempString, choppit(sDetails(190), 20))
 
                 End Select
 
@@ -1058,19 +1065,24 @@ Public Class WDABase
 
             If sRight(sTempText, 1) = "," Then sTempText = sLeft(sTempText, Len(sTempText) - 1)
 
-            SQL = "UPDATE [Students] SET " & sTempText & " WHERE [SMS Number] = ?"
+            SQL = "UPDATE [Students] SET " & sTempText & " WHERE [ID] = ?"
 
             InitialiseCommand()
-            Command.Parameters.AddWithValue("[SMS Number]", "" & sDetails(1))
+            For Each sValue In oValues
+                Command.Parameters.AddWithValue("", sValue)
+            Next
+            Command.Parameters.AddWithValue("[ID]", lRecid)
 
 
         End If
 
         OpenConnection()
 
-        NoOfRecords = Command.ExecuteNonQuery()
-
-        CloseConnection()
+        Try
+            NoOfRecords = Command.ExecuteNonQuery()
+        Finally
+            CloseConnection()
+        End Try
 
         If blogon = True Then
 
@@ -1080,13 +1092,18 @@ Public Class WDABase
             Dim oTempDA As WDABase
             oTempDA = New WDABase
             oTempDA.OpenConnection()
-            oTempDA.SQL = "Select [ID] from [Students] where [SMS Number] = ?"
+            oTempDA.SQL = "Select [ID] from [Students] where [SMS Number] = ? order by [ID] desc"
             oTempDA.InitialiseCommand()
             oTempDA.Command.Parameters.AddWithValue("[SMS Number]", "" & sDetails(1))
             oTempDA.InitialiseDataAdapter()
 
             Dt_Data = New DataTable
-            oTempDA.FillDataTable(Dt_Data)
+            Try
+                oTempDA.FillDataTable(Dt_Data)
+            Catch
+                oTempDA.Dispose()
+                Throw
+            End Try
 
             If Dt_Data.Rows.Count > 0 Then
 
@@ -1114,10 +1131,14 @@ Public Class WDABase
             'New Appointment record
 
             bNewStudent = True
-            SQL = "INSERT INTO [Appointments] ([Student],[Student_ID],[Appointment_date],[Appointment_time],[Date_made],[Before_complete],[After_complete],[User]) VALUES ('" _
-            & twinapostrophes(sAppDetails(3)) & "'," & sAppDetails(4) & ",'" & sAppDetails(1) & "','" & sAppDetails(2) & "','" _
-            & sAppDetails(5) & "',True,True,'" & sAppuser & "')"
+            SQL = "INSERT INTO [Appointments] ([Student],[Student_ID],[Appointment_date],[Appointment_time],[Date_made],[Before_complete],[After_complete],[User]) VALUES (?,?,?,?,?,True,True,?)"
             InitialiseCommand()
+            Command.Parameters.AddWithValue("[Student]", "" & sAppDetails(3))
+            Command.Parameters.AddWithValue("[Student_ID]", "" & sAppDetails(4))
+            Command.Parameters.AddWithValue("[Appointment_date]", "" & sAppDetails(1))
+            Command.Parameters.AddWithValue("[Appointment_time]", "" & sAppDetails(2))
+            Command.Parameters.AddWithValue("[Date_made]", "" & sAppDetails(5))
+            Command.Parameters.AddWithValue("[User]", "" & sAppuser)
 
         Else
 
@@ -1127,6 +1148,8 @@ Public Class WDABase
             'Change data
 
             sfieldvalue = ""
+            Dim oValues As New List(Of String)
+            Dim sValue As String
             bNewStudent = False
 
             sFieldsin = sFieldsin & ","
@@ -1148,28 +1171,28 @@ Public Class WDABase
 
                     Case "[Student]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & twinapostrophes(sAppDetails(3)) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(3))
                     Case "[Appointment_date]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(1) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(1))
                     Case "[Appointment_time]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(2) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(2))
                     Case "[Student_ID]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(4) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(4))
                     Case "[Date_made]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(5) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(5))
                     Case "[Purpose]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(6) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(6))
                     Case "[Notified]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(7) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(7))
                     Case "[Before]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(8) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(8))
                     Case "[Before_complete]"
                         'Text field
                         If sAppDetails(9) = "True" Then
@@ -1179,13 +1202,13 @@ Public Class WDABase
                         End If
                     Case "[Details]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(10) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(10))
                     Case "[After]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(11) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(11))
                     Case "[After_date]"
                         'Text field
-                        sfieldvalue = sfieldvalue & sFieldname & " = """ & sAppDetails(12) & ""","
+                        add_field_value(sfieldvalue, oValues, sFieldname, sAppDetails(12))
                     Case "[After_complete]"
                         'Text field
                         If sAppDetails(13) = "True" Then
@@ -1203,16 +1226,20 @@ Public Class WDABase
 
             If sRight(sfieldvalue, 1) = "," Then sfieldvalue = sLeft(sfieldvalue, Len(sfieldvalue) - 1)
 
-            SQL = "UPDATE [Appointments] SET " & sfieldvalue & " WHERE [ID] = " & lRecid & " and [Appointment_date] = ? and [Appointment_time] = ?"
+            SQL = "UPDATE [Appointments] SET " & sfieldvalue & " WHERE [ID] = " & lRecid
             InitialiseCommand()
-            Command.Parameters.AddWithValue("[Appointment_date]", "" & sAppDetails(1))
-            Command.Parameters.AddWithValue("[Appointment_time]", "" & sAppDetails(2))
+            For Each sValue In oValues
+                Command.Parameters.AddWithValue("", sValue)
+            Next
 
         End If
 
         OpenConnection()
-        NoOfRecords = Command.ExecuteNonQuery()
-        CloseConnection()
+        Try
+            NoOfRecords = Command.ExecuteNonQuery()
+        Finally
+            CloseConnection()
+        End Try
 
         If bNewStudent = True Then
 
@@ -1230,7 +1257,12 @@ Public Class WDABase
             oTempDA.InitialiseDataAdapter()
 
             Dt_Data = New DataTable
-            oTempDA.FillDataTable(Dt_Data)
+            Try
+                oTempDA.FillDataTable(Dt_Data)
+            Catch
+                oTempDA.Dispose()
+                Throw
+            End Try
 
             If Dt_Data.Rows.Count > 0 Then
 
@@ -1252,9 +1284,17 @@ Public Class WDABase
         InitialiseCommand()
         OpenConnection()
 
-        NoOfRecords = Command.ExecuteNonQuery()
-        CloseConnection()
+        Try
+            NoOfRecords = Command.ExecuteNonQuery()
+        Finally
+            CloseConnection()
+        End Try
 
+    End Sub
+    ' Adds "sFieldname = ?," to the SET text of an UPDATE, and the value for that ? to oValues.
+    Private Sub add_field_value(ByRef sText As String, ByVal oValues As List(Of String), ByVal sFieldname As String, ByVal sValue As String)
+        sText = sText & sFieldname & " = ?,"
+        oValues.Add("" & sValue)
     End Sub
     Function choppit(ByVal stext As String, ByVal iLen As Integer) As String
 

@@ -77,7 +77,7 @@ Public Class WDABaseTests
     End Sub
 
     <Fact>
-    Public Sub An_existing_student_is_updated_by_SMS_number_with_the_values_as_written()
+    Public Sub An_existing_student_is_updated_by_ID_with_the_values_as_written()
         Using db As New TestDatabase, WDA As New WDABase
             ClearDetails()
             sDetails(1) = "10002"
@@ -90,6 +90,14 @@ Public Class WDABaseTests
 
             Assert.Equal(New Object() {"O'Connor-Reid", "Class", "Year 14 options", "09 555 0199", 1L}, db.Query("SELECT [Family name], [First names], [Yr14opts], [Docphone], [Changed] FROM [Students] WHERE [ID] = 2").Rows(0).ItemArray)
             Assert.Equal(New Object() {"Aroha Mere", 0L}, db.Query("SELECT [First names], [Changed] FROM [Students] WHERE [ID] = 1").Rows(0).ItemArray)
+
+            ' A new SMS number, and a double quote in what the student typed.
+            sDetails(1) = "10009"
+            sDetails(4) = "Jim ""JJ"""
+            Using WDA2 As New WDABase
+                WDA2.save_student(2, "[SMS Number],[Preferred name]")
+            End Using
+            Assert.Equal(New Object() {"10009", "Jim ""JJ"""}, db.Query("SELECT [SMS Number], [Preferred name] FROM [Students] WHERE [ID] = 2").Rows(0).ItemArray)
         End Using
     End Sub
 
@@ -102,20 +110,23 @@ Public Class WDABaseTests
             sAppDetails(3) = "Jim O'Connor"
             sAppDetails(4) = "2"
             sAppDetails(5) = "15/12/2026"
-            sAppuser = "mwilson"
+            sAppuser = "m.o'brien"
             Dim lRecid As Long = 0
             Using WDA As New WDABase
                 WDA.save_appointment(lRecid, "")
             End Using
-            Assert.Equal(New Object() {lRecid, "Jim O'Connor", 2L, True, True, "mwilson"}, db.Query("SELECT [ID], [Student], [Student_ID], [Before_complete], [After_complete], [User] FROM [Appointments]").Rows(0).ItemArray)
+            Assert.Equal(New Object() {lRecid, "Jim O'Connor", 2L, True, True, "m.o'brien"}, db.Query("SELECT [ID], [Student], [Student_ID], [Before_complete], [After_complete], [User] FROM [Appointments]").Rows(0).ItemArray)
 
-            sAppDetails(6) = "Subject choices for Year 12"
+            ' A new date and time, and an apostrophe and double quotes in the text.
+            sAppDetails(1) = "21/12/2026"
+            sAppDetails(2) = "11:00"
+            sAppDetails(6) = "Subject choices for ""Year 12"""
             sAppDetails(9) = "False"
             sAppDetails(13) = "True"
             Using WDA As New WDABase
-                WDA.save_appointment(lRecid, "[Purpose],[Before_complete],[After_complete]")
+                WDA.save_appointment(lRecid, "[Student],[Appointment_date],[Appointment_time],[Purpose],[Before_complete],[After_complete]")
             End Using
-            Assert.Equal(New Object() {"Subject choices for Year 12", False, True}, db.Query("SELECT [Purpose], [Before_complete], [After_complete] FROM [Appointments]").Rows(0).ItemArray)
+            Assert.Equal(New Object() {"Jim O'Connor", "21/12/2026", "11:00", "Subject choices for ""Year 12""", False, True}, db.Query("SELECT [Student], [Appointment_date], [Appointment_time], [Purpose], [Before_complete], [After_complete] FROM [Appointments]").Rows(0).ItemArray)
 
             Using WDA As New WDABase
                 WDA.delete_appointment(lRecid)
