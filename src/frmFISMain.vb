@@ -21,7 +21,7 @@ Public Class frmFISMain
         If bPriraLio = True Then
             ' Logged only once Load has set bPriraLio. End then stops the process at once,
             ' without raising FormClosing on open forms.
-            add_to_audit(Format(Today(), "dd/MM/yyyy").ToString, Format(Now(), "hh:mm").ToString, sUsername, lStudentpassed.ToString, "Exited from PriraLio")
+            add_to_audit(Format(Today(), "dd/MM/yyyy").ToString, Format(Now(), "HH:mm").ToString, sUsername, lStudentpassed.ToString, "Exited from PriraLio")
         End If
         End
 

@@ -339,7 +339,7 @@ Public Class frmFISSplash
 
         End If  'If txtLogon.Text = "" Or txtPassword.Text = "" Then
 
-        panelPause.Visible = True
+        panelPause.Visible = (isplactive = 2)
         panelPause.Refresh()
         Application.DoEvents()
 
@@ -351,7 +351,7 @@ Public Class frmFISSplash
             retrieve_colours()
 
             add_to_audit(Format(Today, "dd/MM/yyyy").ToString, _
-                         Format(Now, "hh:mm").ToString, _
+                         Format(Now, "HH:mm").ToString, _
                          sUsername, _
                          lStudentpassed.ToString, _
                         "Logged on to PriraLio")
