@@ -1125,6 +1125,8 @@ Public Class WDABase
         Dim iPos As Integer
         Dim sFieldname As String
         Dim sfieldvalue As String
+        Dim oValues As New List(Of String)
+        Dim sValue As String
 
         If lRecid = 0 Then
 
@@ -1148,8 +1150,6 @@ Public Class WDABase
             'Change data
 
             sfieldvalue = ""
-            Dim oValues As New List(Of String)
-            Dim sValue As String
             bNewStudent = False
 
             sFieldsin = sFieldsin & ","

@@ -47,10 +47,6 @@ Module modFIS
         Return Microsoft.VisualBasic.Right(sText, iLength)
     End Function
 
-    Public Function twinapostrophes(ByVal sText As String) As String
-        Return Replace("" & sText, "'", "''")
-    End Function
-
     ''' <summary>
     ''' The setting sName from the [Defaults] table; empty where it is not set.
     ''' </summary>
