@@ -1081,13 +1081,13 @@ Partial Class frmPriraLios
         Me.cpp1.StatusBar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cpp1.StatusBar.TabIndex = 4
         Me.cpp1.TabIndex = 60
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
-        InitializeComponentPart8()
+        InitializeDetails()
+        InitializeYear7Year8Year10()
+        InitializeYear11Year12Year13()
+        InitializeAllYearsSubjectsNotes()
+        InitializeCaregiversStandardsWorkYear9()
+        InitializeYear14EventsDestinationPhotos()
+        InitializeNotesPanelAndForm()
     End Sub
 
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -2,7 +2,7 @@ Partial Class frmPriraLios
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeYear11Year12Year13()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPriraLios))
         Me.grdGoals10.Size = New System.Drawing.Size(573, 220)
         Me.grdGoals10.TabIndex = 3
