@@ -1,7 +1,7 @@
 Public Class frmFISSplash
     Dim iAttempts As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFISSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ifile As Integer
         Dim knowndate As Date
@@ -77,7 +77,7 @@ Public Class frmFISSplash
                     Dim iAnswer As Integer
                     iAnswer = MsgBox("A more recent version of PriraLio is available on the file server" & Chr(13) & _
                                     "Do you wish to copy it to this terminal?", MsgBoxStyle.YesNo)
-                    If iAnswer = 6 Then
+                    If iAnswer = MsgBoxResult.Yes Then
                         Shell(sApppath & "\FISUpdate.exe", AppWinStyle.MinimizedFocus, False)
                         Me.Close()
                         Me.Dispose()
@@ -253,19 +253,19 @@ Public Class frmFISSplash
     End Sub
 
     Private Sub cmdEnter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdEnter.Click
-        Dim lname As String
-        Dim isplactive As Integer
-        Dim ipasswordfound As Boolean
-        Dim ain As Integer
+        Dim sStoredpassword As String
+        Dim iLogonstate As Integer
+        Dim bPasswordfound As Boolean
+        Dim iAnswer As Integer
         Dim n As Integer
-        Dim adc As New WDABase
+        Dim WDA As New WDABase
 
         sUsername = "Name not retrieved"
 
         If txtLogon.Text = "" Or txtPassword.Text = "" Then
             MsgBox("Please enter your logon and password")
         ElseIf UCase(txtLogon.Text) = "ENTRY" And UCase(txtPassword.Text) = "WORS" Then
-            isplactive = 2
+            iLogonstate = 2
             sLogon = "Selbetor"
             sUsername = "Selbetor Software"
             sRights = ""
@@ -280,13 +280,13 @@ Public Class frmFISSplash
                 End 'application terminates
             End If
 
-            adc.OpenConnection()
-            adc.SQL = "Select * from [Students] where [Logon] = '" & Replace(txtLogon.Text, "'", "''") & "'"
-            adc.InitialiseCommand()
-            adc.InitialiseDataAdapter()
+            WDA.OpenConnection()
+            WDA.SQL = "Select * from [Students] where [Logon] = '" & Replace(txtLogon.Text, "'", "''") & "'"
+            WDA.InitialiseCommand()
+            WDA.InitialiseDataAdapter()
 
             Dim pdatatable As New DataTable
-            adc.FillDataTable(pdatatable)
+            WDA.FillDataTable(pdatatable)
             If pdatatable.Rows.Count > 0 Then
                 lStudentpassed = 0
                 Dim pdatarow As DataRow
@@ -294,17 +294,17 @@ Public Class frmFISSplash
 
                     pdatarow = pdatatable.Rows(n)
 
-                    lname = sLeft(pdatarow.Item("Password") & Space(10), 10)
+                    sStoredpassword = sLeft(pdatarow.Item("Password") & Space(10), 10)
 
                     If UCase(txtPassword.Text) = "FORGOTTEN" Then
                         MsgBox("Please contact you Careers Advisor for assistance")
-                        adc.Dispose()
+                        WDA.Dispose()
                         End 'application terminates
-                    ElseIf UCase(txtPassword.Text) = UCase(decode_password(lname)) Then
+                    ElseIf UCase(txtPassword.Text) = UCase(decode_password(sStoredpassword)) Then
                         lStudentpassed = Val(pdatarow.Item(0))
-                        ValtxtYear = Val("" & pdatarow.Item(6))
-                        isplactive = 2
-                        ipasswordfound = True
+                        iYearpassed = Val("" & pdatarow.Item(6))
+                        iLogonstate = 2
+                        bPasswordfound = True
                         sUsername = "" & pdatarow.Item(3) & pdatarow.Item(1)
                         sStudentpassed = "" & pdatarow.Item(2) & " " & pdatarow.Item(1)
                         sYearpassed = "" & pdatarow.Item(6)
@@ -312,9 +312,9 @@ Public Class frmFISSplash
                     End If
 
                 Next n  'For n = 0 To pdatatable.Rows.Count - 1
-                If ipasswordfound = False Then
-                    ain = MsgBox("Entry code found but password incorrect.", MsgBoxStyle.RetryCancel)
-                    If ain <> 4 Then
+                If bPasswordfound = False Then
+                    iAnswer = MsgBox("Entry code found but password incorrect.", MsgBoxStyle.RetryCancel)
+                    If iAnswer <> MsgBoxResult.Retry Then
                         End 'application terminates
                     Else
                         txtPassword.SelectionStart = 0
@@ -323,11 +323,11 @@ Public Class frmFISSplash
                     End If
                 End If
             Else
-                ain = MsgBox("Entry code not recognised." & Chr(13) & _
+                iAnswer = MsgBox("Entry code not recognised." & Chr(13) & _
                              "Please note that access to this program is available only to students using their" & Chr(13) & _
                              "entry code and password allocated to them via the main program", MsgBoxStyle.RetryCancel)
 
-                If ain <> 4 Then
+                If iAnswer <> MsgBoxResult.Retry Then
                     End 'application terminates
                 Else
                     txtLogon.SelectionStart = 0
@@ -335,23 +335,23 @@ Public Class frmFISSplash
                     txtLogon.Focus()
                 End If
             End If  'If pdatatable.Rows.Count > 0 Then
-            adc.Dispose()
+            WDA.Dispose()
 
         End If  'If txtLogon.Text = "" Or txtPassword.Text = "" Then
 
-        panelPause.Visible = (isplactive = 2)
+        panelPause.Visible = (iLogonstate = 2)
         panelPause.Refresh()
         Application.DoEvents()
 
-        If isplactive = 2 Then
+        If iLogonstate = 2 Then
 
             ' load colour settings  from the action file - all thsoe 
             ' not retrieved will be set to defaults
 
             retrieve_colours()
 
-            add_to_audit(Format(Today, "dd/MM/yyyy").ToString, _
-                         Format(Now, "HH:mm").ToString, _
+            add_to_audit(Format(Today, "dd/MM/yyyy"), _
+                         Format(Now, "HH:mm"), _
                          sUsername, _
                          lStudentpassed.ToString, _
                         "Logged on to PriraLio")

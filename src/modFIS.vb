@@ -14,7 +14,7 @@ Module modFIS
     Public lStudentpassed As Long
     Public sStudentpassed As String
     Public sYearpassed As String
-    Public ValtxtYear As Integer
+    Public iYearpassed As Integer
     Public bFirst_entry As Boolean
     Public bPriraLio As Boolean
     Public bKamar As Boolean
