@@ -21,13 +21,13 @@ Public Class frmFISMain
         If bPriraLio = True Then
             ' Logged only once Load has set bPriraLio. End then stops the process at once,
             ' without raising FormClosing on open forms.
-            add_to_audit(Format(Today(), "dd/MM/yyyy").ToString, Format(Now(), "HH:mm").ToString, sUsername, lStudentpassed.ToString, "Exited from PriraLio")
+            add_to_audit(Format(Today(), "dd/MM/yyyy"), Format(Now(), "HH:mm"), sUsername, lStudentpassed.ToString, "Exited from PriraLio")
         End If
         End
 
     End Sub
 
-    Private Sub frmFIMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmFISMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Timer1.Enabled = True
     End Sub
     ''' <summary>
@@ -65,7 +65,7 @@ Public Class frmFISMain
 
     End Sub
 
-    Private Sub frmFIMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFISMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Panel1.BackColor = lchosenbackcolour
         load_student_fieldnames()
         Dim sReply As String = get_default("CMPath")
