@@ -92,7 +92,7 @@ Public Class frmFIRequest
 
     Private Sub grdStaff_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles grdStaff.Click
 
-        Dim j As String = grdStaff.Selection.FirstRow
+        Dim j As Integer = grdStaff.Selection.FirstRow
         lblCode.Text = grdStaff.Cell(j, 0).Text
         lblWho.Text = grdStaff.Cell(j, 1).Text
 
