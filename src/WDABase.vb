@@ -214,14 +214,13 @@ Public Class WDABase
     End Function
     Public Sub delete_student(ByVal lRec As Long)
 
-        Dim NoOfRecords As Long
         SQL = "DELETE * FROM [Students] WHERE [ID] = " & lRec.ToString
 
         InitialiseCommand()
         OpenConnection()
 
         Try
-            NoOfRecords = Command.ExecuteNonQuery()
+            Command.ExecuteNonQuery()
         Finally
             CloseConnection()
         End Try
@@ -249,13 +248,7 @@ Public Class WDABase
     End Function
     Public Sub save_student_text_data(ByVal lRec As Long, ByVal sField As String, ByVal sText As String)
 
-        Dim NoOfRecords As Integer
-        Dim sfieldvalue As String
-
-
-        sfieldvalue = sField & " = ?"
-
-        SQL = "UPDATE [Students] SET " & sfieldvalue & " WHERE [ID] = " & lRec
+        SQL = "UPDATE [Students] SET " & sField & " = ? WHERE [ID] = " & lRec
 
         InitialiseCommand()
         Command.Parameters.AddWithValue(sField, "" & sText)
@@ -263,7 +256,7 @@ Public Class WDABase
         OpenConnection()
 
         Try
-            NoOfRecords = Command.ExecuteNonQuery()
+            Command.ExecuteNonQuery()
         Finally
             CloseConnection()
         End Try
@@ -271,25 +264,19 @@ Public Class WDABase
     End Sub
     Public Sub save_student(ByRef lRecid As Long, ByVal sFieldsin As String)
 
-        Dim bNewStudent As Boolean
-        Dim blogon As Boolean
-        Dim NoOfRecords As Integer
+        Dim bEntryallocate As Boolean
+        Dim bNewrecord As Boolean
         Dim i As Integer
-        Dim ilenpin As Integer
 
-        If "" & get_default("Entry allocate") = "True" Then
-            bNewStudent = True
+        If get_default("Entry allocate") = "True" Then
+            bEntryallocate = True
         Else
-            bNewStudent = False
-        End If
-        ilenpin = CInt(Val("" & get_default("Pin digits")))
-        If bNewStudent = True And ilenpin = 0 Then
-            ilenpin = 4
+            bEntryallocate = False
         End If
 
         If lRecid = -999 Then
             'New student record
-            blogon = True
+            bNewrecord = True
 
             Dim sFields As String = sFieldsin
             Dim sLogon As String = ""
@@ -301,9 +288,7 @@ Public Class WDABase
             Dim sParamList As String
             Dim sPassword As String
 
-            If bNewStudent = True Then
-
-                sFields = sFieldsin
+            If bEntryallocate = True Then
 
                 'Create Logon from family and given name
 
@@ -370,8 +355,6 @@ Public Class WDABase
 
             'Add the command parameters for building the new record
 
-            i = 0
-
             sFieldsin = sFieldsin & ","
             pos = InStr(sFieldsin, ",")
             Do Until pos = 0
@@ -390,37 +373,26 @@ Public Class WDABase
                 Select Case sTempString
                     Case "[Family name]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(2))
-                        i = i + 1
                     Case "[First names]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(5))
-                        i = i + 1
                     Case "[Preferred name]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(4))
-                        i = i + 1
                     Case "[SMS Number]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(1))
-                        i = i + 1
                     Case "[NSID]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(14))
-                        i = i + 1
                     Case "[Yearlevel]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(9))
-                        i = i + 1
                     Case "[Class]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(6))
-                        i = i + 1
                     Case "[Group]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(201))
-                        i = i + 1
                     Case "[Gender]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(10))
-                        i = i + 1
                     Case "[Date of Birth]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(13))
-                        i = i + 1
                     Case "[Ethnicity]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(11))
-                        i = i + 1
                     Case "[Home phone]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(15))
                     Case "[Cell phone]"
@@ -445,82 +417,57 @@ Public Class WDABase
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(51))
                     Case "[Mailto]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(25))
-                        i = i + 1
                     Case "[CG1Name]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(167))
-                        i = i + 1
                     Case "[CG1Add1]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(168))
-                        i = i + 1
                     Case "[CG1Add2]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(169))
-                        i = i + 1
                     Case "[CG1Add3]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(170))
-                        i = i + 1
                     Case "[CG1Add4]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(171))
-                        i = i + 1
                     Case "[CG1Hphone]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(26))
-                        i = i + 1
                     Case "[CG1Wphone]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(27))
-                        i = i + 1
                     Case "[CG1Cphone]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(28))
-                        i = i + 1
                     Case "[CG1Email]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(29))
-                        i = i + 1
                     Case "[CG2Name]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(172))
-                        i = i + 1
                     Case "[CG2Add1]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(173))
-                        i = i + 1
                     Case "[CG2Add2]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(174))
-                        i = i + 1
                     Case "[CG2Add3]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(175))
-                        i = i + 1
                     Case "[CG2Add4]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(176))
-                        i = i + 1
                     Case "[CG2Hphone]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(30))
-                        i = i + 1
                     Case "[CG2Wphone]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(31))
-                        i = i + 1
                     Case "[CG2Cphone]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(32))
-                        i = i + 1
                     Case "[CG2Email]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(33))
-                        i = i + 1
                     Case "[NZQA]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(49))
-                        i = i + 1
                     Case "[Medical]"
                         Command.Parameters.AddWithValue(sTempString, "" & sDetails(48))
-                        i = i + 1
                     Case "[CG1Relat]"
                         Command.Parameters.AddWithValue(sTempString, "" & choppit(sDetails(187), 30))
-                        i = i + 1
                     Case "[CG2Relat]"
                         Command.Parameters.AddWithValue(sTempString, "" & choppit(sDetails(188), 30))
                     Case "[Doctor]"
                         Command.Parameters.AddWithValue(sTempString, "" & choppit(sDetails(189), 30))
-                        i = i + 1
                     Case "[Docphone]"
                         Command.Parameters.AddWithValue(sTempString, "" & choppit(sDetails(190), 30))
-                        i = i + 1
                     Case "[Changed]"
                         'No need to replace parameter value as already true the first time.
                         Command.Parameters.AddWithValue("[Changed]", 1)
-                        i = i + 1
 
                 End Select
                 pos = InStr(sFieldsin, ",")
@@ -544,9 +491,9 @@ Public Class WDABase
 
             'Process logon if changed
 
-            blogon = False
+            bNewrecord = False
 
-            If bNewStudent = True Then
+            If bEntryallocate = True Then
 
                 'Only if the logon or password have not already been added to the update text
                 'Then create the logon from the name and allocate a new password if required
@@ -1079,12 +1026,12 @@ Public Class WDABase
         OpenConnection()
 
         Try
-            NoOfRecords = Command.ExecuteNonQuery()
+            Command.ExecuteNonQuery()
         Finally
             CloseConnection()
         End Try
 
-        If blogon = True Then
+        If bNewrecord = True Then
 
             'Get the record ID of the new record added
 
@@ -1120,8 +1067,7 @@ Public Class WDABase
     End Sub
     Public Sub save_appointment(ByRef lRecid As Long, ByVal sFieldsin As String)
 
-        Dim bNewStudent As Boolean
-        Dim NoOfRecords As Integer
+        Dim bNewAppointment As Boolean
         Dim iPos As Integer
         Dim sFieldname As String
         Dim sfieldvalue As String
@@ -1132,7 +1078,7 @@ Public Class WDABase
 
             'New Appointment record
 
-            bNewStudent = True
+            bNewAppointment = True
             SQL = "INSERT INTO [Appointments] ([Student],[Student_ID],[Appointment_date],[Appointment_time],[Date_made],[Before_complete],[After_complete],[User]) VALUES (?,?,?,?,?,True,True,?)"
             InitialiseCommand()
             Command.Parameters.AddWithValue("[Student]", "" & sAppDetails(3))
@@ -1150,7 +1096,7 @@ Public Class WDABase
             'Change data
 
             sfieldvalue = ""
-            bNewStudent = False
+            bNewAppointment = False
 
             sFieldsin = sFieldsin & ","
             iPos = InStr(sFieldsin, ",")
@@ -1236,12 +1182,12 @@ Public Class WDABase
 
         OpenConnection()
         Try
-            NoOfRecords = Command.ExecuteNonQuery()
+            Command.ExecuteNonQuery()
         Finally
             CloseConnection()
         End Try
 
-        If bNewStudent = True Then
+        If bNewAppointment = True Then
 
             'Get the record ID of the new record added
 
@@ -1278,14 +1224,13 @@ Public Class WDABase
     End Sub
     Public Sub delete_appointment(ByVal lRec As Long)
 
-        Dim NoOfRecords As Long
         SQL = "DELETE * FROM [Appointments] WHERE [ID] = " & lRec.ToString
 
         InitialiseCommand()
         OpenConnection()
 
         Try
-            NoOfRecords = Command.ExecuteNonQuery()
+            Command.ExecuteNonQuery()
         Finally
             CloseConnection()
         End Try
